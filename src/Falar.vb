@@ -2,9 +2,6 @@ Public Class Falar
 
     Private Sub btnFalar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFalar.Click
         Dim Voz1 As New SpeechLib.SpVoiceClass
-        Dim theCategory As SpeechLib.SpObjectTokenCategory
-
-        theCategory = New SpeechLib.SpObjectTokenCategoryClass
 
         Dim Msg As String = String.Empty 'Mensagem que o sistema vai falar para o usuário.
 

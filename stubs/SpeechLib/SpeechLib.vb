@@ -2,13 +2,6 @@
 ' it hands speech on to espeak-ng. Where the environment variable SPEECHLIB_WAV names a file,
 ' espeak-ng writes the speech there instead of playing it. Only the members that Falar.vb calls.
 
-Public Interface SpObjectTokenCategory
-End Interface
-
-Public Class SpObjectTokenCategoryClass
-    Implements SpObjectTokenCategory
-End Class
-
 Public Class SpVoiceClass
     Private lastSpeech As Process
     Private lastStream As Integer
