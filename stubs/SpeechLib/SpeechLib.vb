@@ -4,14 +4,13 @@
 
 Public Class SpVoiceClass
     Private lastSpeech As Process
-    Private lastStream As Integer
 
     Public Property Rate As Integer = 0 '-10 a 10, 0 normal.
     Public Property Volume As Integer = 100 '0 a 100, 100 normal.
     Public Property SynchronousSpeakTimeout As Integer = 10000 'Milissegundos.
 
-    ' Returns once the speech has ended, with the number of its stream.
-    Public Function Speak(ByVal Text As String) As Integer
+    ' Returns once the speech has ended.
+    Public Sub Speak(ByVal Text As String)
         ' espeak-ng's -a is 100 at normal volume; its normal speed is 175 words a minute,
         ' and SAPI's rate 10 is about three times that, -10 about a third.
         Dim args As String = "--stdin -a " & Volume & " -s " & CInt(175 * 3 ^ (Rate / 10))
@@ -25,9 +24,7 @@ Public Class SpVoiceClass
         lastSpeech.StandardInput.BaseStream.Write(bytes, 0, bytes.Length)
         lastSpeech.StandardInput.Close()
         lastSpeech.WaitForExit()
-        lastStream += 1
-        Return lastStream
-    End Function
+    End Sub
 
     Public Function WaitUntilDone(ByVal msTimeout As Integer) As Boolean
         Return lastSpeech Is Nothing OrElse lastSpeech.WaitForExit(msTimeout)
